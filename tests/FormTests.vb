@@ -4,6 +4,8 @@ Imports CryptoSysAPI
 Public Class FormTests
     Private Const FipsKey As String = "000102030405060708090A0B0C0D0E0F"
     Private Const FipsPlain As String = "00112233445566778899AABBCCDDEEFF"
+    Private Const Sp800Key As String = "2B7E151628AED2A6ABF7158809CF4F3C"
+    Private Const Sp800Plain As String = "6BC1BEE22E409F96E93D7E117393172AAE2D8A571E"
 
     <Fact>
     Public Sub Start_ShowsTheLibrarysVersionPlatformAndCompileTime()
@@ -94,44 +96,29 @@ Public Class FormTests
                End Sub)
     End Sub
 
-    ' FIPS 197 appendix C for AES; the DES and TDEA examples of FIPS 46 and SP 800-67; Blowfish's own.
+    ' FIPS 197 appendix C for AES, the DES and TDEA examples of FIPS 46 and SP 800-67 and Blowfish's own,
+    ' in ECB; SP 800-38A's AES-128 examples in the other modes: CBC on two blocks, the rest on a block and a part.
     <Theory>
-    <InlineData("optAES128", FipsKey, FipsPlain, "69C4E0D86A7B0430D8CDB78070B4C55A")>
-    <InlineData("optAES192", FipsKey & "1011121314151617", FipsPlain, "DDA97CA4864CDFE06EAF70A0EC0D7191")>
-    <InlineData("optAES256", FipsKey & "101112131415161718191A1B1C1D1E1F", FipsPlain, "8EA2B7CA516745BFEAFC49904B496089")>
-    <InlineData("optDES", "133457799BBCDFF1", "0123456789ABCDEF", "85E813540F0AB405")>
-    <InlineData("optTDEA", "0123456789ABCDEF23456789ABCDEF01456789ABCDEF0123", "5468652071756663", "A826FD8CE53B855F")>
-    <InlineData("optBLF", "0000000000000000", "0000000000000000", "4EF997456198DD78")>
-    Public Sub Encrypt_MatchesThePublishedVector_AndDecryptsBack(algorithm As String, key As String, plain As String, cipher As String)
+    <InlineData("optAES128", "optModeECB", FipsKey, "", FipsPlain, "69C4E0D86A7B0430D8CDB78070B4C55A")>
+    <InlineData("optAES192", "optModeECB", FipsKey & "1011121314151617", "", FipsPlain, "DDA97CA4864CDFE06EAF70A0EC0D7191")>
+    <InlineData("optAES256", "optModeECB", FipsKey & "101112131415161718191A1B1C1D1E1F", "", FipsPlain, "8EA2B7CA516745BFEAFC49904B496089")>
+    <InlineData("optDES", "optModeECB", "133457799BBCDFF1", "", "0123456789ABCDEF", "85E813540F0AB405")>
+    <InlineData("optTDEA", "optModeECB", "0123456789ABCDEF23456789ABCDEF01456789ABCDEF0123", "", "5468652071756663", "A826FD8CE53B855F")>
+    <InlineData("optBLF", "optModeECB", "0000000000000000", "", "0000000000000000", "4EF997456198DD78")>
+    <InlineData("optAES128", "optModeCBC", Sp800Key, FipsKey, Sp800Plain & "03AC9C9EB76FAC45AF8E51", "7649ABAC8119B246CEE98E9B12E9197D5086CB9B507219EE95DB113A917678B2")>
+    <InlineData("optAES128", "optModeCFB", Sp800Key, FipsKey, Sp800Plain, "3B3FD92EB72DAD20333449F8E83CFB4AC8A64537A0")>
+    <InlineData("optAES128", "optModeOFB", Sp800Key, FipsKey, Sp800Plain, "3B3FD92EB72DAD20333449F8E83CFB4A7789508D16")>
+    <InlineData("optAES128", "optModeCTR", Sp800Key, "F0F1F2F3F4F5F6F7F8F9FAFBFCFDFEFF", Sp800Plain, "874D6191B620E3261BEF6864990DB6CE9806F66B79")>
+    Public Sub Encrypt_MatchesThePublishedVector_AndDecryptsBack(algorithm As String, mode As String, key As String, iv As String, plain As String, cipher As String)
         OnForm(Sub(form)
-                   Choose(form, algorithm, "optNoPad", "optPTHex")
+                   Choose(form, algorithm, mode, "optNoPad", "optPTHex")
                    form.txtKey.Text = key
-                   form.txtPlain.Text = plain
-                   form.cmdSetKey.PerformClick()
-                   form.cmdEncrypt.PerformClick()
-                   Assert.Equal(cipher, form.txtCipherHex.Text)
-                   Assert.Equal(cipher, BitConverter.ToString(Convert.FromBase64String(form.txtCipher64.Text)).Replace("-", ""))
-                   form.cmdDecrypt.PerformClick()
-                   Assert.Equal(plain, form.txtDecryptHex.Text)
-               End Sub)
-    End Sub
-
-    ' SP 800-38A's AES-128 examples: CTR, CFB and OFB on a block and a part, CBC on two blocks.
-    <Theory>
-    <InlineData("optModeCBC", "000102030405060708090A0B0C0D0E0F", "6BC1BEE22E409F96E93D7E117393172AAE2D8A571E03AC9C9EB76FAC45AF8E51",
-                "7649ABAC8119B246CEE98E9B12E9197D5086CB9B507219EE95DB113A917678B2")>
-    <InlineData("optModeCFB", "000102030405060708090A0B0C0D0E0F", "6BC1BEE22E409F96E93D7E117393172AAE2D8A571E", "3B3FD92EB72DAD20333449F8E83CFB4AC8A64537A0")>
-    <InlineData("optModeOFB", "000102030405060708090A0B0C0D0E0F", "6BC1BEE22E409F96E93D7E117393172AAE2D8A571E", "3B3FD92EB72DAD20333449F8E83CFB4A7789508D16")>
-    <InlineData("optModeCTR", "F0F1F2F3F4F5F6F7F8F9FAFBFCFDFEFF", "6BC1BEE22E409F96E93D7E117393172AAE2D8A571E", "874D6191B620E3261BEF6864990DB6CE9806F66B79")>
-    Public Sub EncryptInEachMode_MatchesThePublishedVector_AndDecryptsBack(mode As String, iv As String, plain As String, cipher As String)
-        OnForm(Sub(form)
-                   Choose(form, mode, "optNoPad", "optPTHex")
-                   form.txtKey.Text = "2B7E151628AED2A6ABF7158809CF4F3C"
                    form.txtIV.Text = iv
                    form.txtPlain.Text = plain
                    form.cmdSetKey.PerformClick()
                    form.cmdEncrypt.PerformClick()
                    Assert.Equal(cipher, form.txtCipherHex.Text)
+                   Assert.Equal(cipher, BitConverter.ToString(Convert.FromBase64String(form.txtCipher64.Text)).Replace("-", ""))
                    form.cmdDecrypt.PerformClick()
                    Assert.Equal(plain, form.txtDecryptHex.Text)
                End Sub)
