@@ -41,6 +41,7 @@ Friend Class frmCryptoSys
             ' Set key and IV
 
             Dim strActiveKey As String = SetKey()
+            If strActiveKey.Length = 0 Then Exit Sub
             Dim strActiveIV As String = SetIV()
 
             ' Clear other text boxes
@@ -111,6 +112,7 @@ Friend Class frmCryptoSys
         Try
             Dim nBlocLen As Integer = GetBlockLen()
             Dim strKeyHex As String = SetKey()
+            If strKeyHex.Length = 0 Then Exit Sub
             Dim strIVHex As String = SetIV()
             txtDecrypt.Text = ""
             txtDecryptHex.Text = ""
