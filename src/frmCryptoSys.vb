@@ -110,7 +110,6 @@ Friend Class frmCryptoSys
     Private Sub cmdDecrypt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDecrypt.Click
 
         Try
-            Dim nBlocLen As Integer = GetBlockLen()
             Dim strKeyHex As String = SetKey()
             If strKeyHex.Length = 0 Then Exit Sub
             Dim strIVHex As String = SetIV()
@@ -317,7 +316,7 @@ Friend Class frmCryptoSys
     End Function
 
     Private Function GetModeStr() As String
-        GetModeStr = CStr(GetModeEnum.ToString)
+        GetModeStr = GetModeEnum.ToString
     End Function
     Private Function GetModeEnum() As CR_MODE
         If optModeCBC.Checked Then
