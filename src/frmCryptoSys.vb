@@ -4,7 +4,7 @@ Imports CR = CryptoSysAPI.Cnv
 Imports CR_C = CryptoSysAPI.Cipher
 Imports CR_A128 = CryptoSysAPI.Aes128
 Imports CR_A192 = CryptoSysAPI.Aes192
-Imports CR_A = CryptoSysAPI.Aes256
+Imports CR_A256 = CryptoSysAPI.Aes256
 Imports CR_D = CryptoSysAPI.Des
 Imports CR_T = CryptoSysAPI.Tdea
 Imports CR_B = CryptoSysAPI.Blowfish
@@ -86,7 +86,7 @@ Friend Class frmCryptoSys
             ElseIf optAES192.Checked Then
                 strCipherHex = CR_A192.Encrypt(strInputHex, strActiveKey, enMode, strActiveIV)
             ElseIf optAES256.Checked Then
-                strCipherHex = CR_A.Encrypt(strInputHex, strActiveKey, enMode, strActiveIV)
+                strCipherHex = CR_A256.Encrypt(strInputHex, strActiveKey, enMode, strActiveIV)
             ElseIf optBLF.Checked Then
                 strCipherHex = CR_B.Encrypt(strInputHex, strActiveKey, enMode, strActiveIV)
             End If
@@ -136,7 +136,7 @@ Friend Class frmCryptoSys
             ElseIf optAES192.Checked Then
                 strOutputHex = CR_A192.Decrypt(strCipher, strKeyHex, enMode, strIVHex)
             ElseIf optAES256.Checked Then
-                strOutputHex = CR_A.Decrypt(strCipher, strKeyHex, enMode, strIVHex)
+                strOutputHex = CR_A256.Decrypt(strCipher, strKeyHex, enMode, strIVHex)
             ElseIf optBLF.Checked Then
                 strOutputHex = CR_B.Decrypt(strCipher, strKeyHex, enMode, strIVHex)
             End If
